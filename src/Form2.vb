@@ -204,7 +204,7 @@ Public Class Form2
         Dim v As String
         If My.Computer.Network.IsAvailable Then
             Dim con As New SqlConnection
-            con.ConnectionString = "Data Source=203.0.113.10,1533\Sql2008;Initial Catalog=intelliActivation;Persist Security Info=True;User ID=<db-user>;Password=<db-password>"
+            con.ConnectionString = Configuration.ConfigurationManager.ConnectionStrings("intelliActivation").ConnectionString
 
             Dim cmd As New SqlCommand()
             cmd.Connection = con

@@ -144,7 +144,7 @@ Public Class Setup
 
                     Dim myConnection As New SqlConnection
 
-                    myConnection.ConnectionString = "Data Source=203.0.113.10,1533\Sql2008;Initial Catalog=intelliActivation;Persist Security Info=True;User ID=activation;Password=YOUR_DB_PASSWORD"
+                    myConnection.ConnectionString = Configuration.ConfigurationManager.ConnectionStrings("intelliActivation").ConnectionString
 
                     BackgroundWorker1_DoWork(sender, e)
                     myConnection.Open()
@@ -212,7 +212,7 @@ Public Class Setup
 
                     Dim myConnection As New SqlConnection
 
-                    myConnection.ConnectionString = "Data Source=203.0.113.10,1533\Sql2008;Initial Catalog=intelliActivation;Persist Security Info=True;User ID=activation;Password=YOUR_DB_PASSWORD"
+                    myConnection.ConnectionString = Configuration.ConfigurationManager.ConnectionStrings("intelliActivation").ConnectionString
 
                     BackgroundWorker1_DoWork(sender, e)
                     myConnection.Open()

@@ -18,6 +18,7 @@ Public Class Trialover
     Private Sub Trialover_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         swidcreation()
+        Me.BackgroundWorker1.RunWorkerAsync()
         check()
     End Sub
     Public Sub swidcreation()
@@ -90,7 +91,7 @@ Public Class Trialover
         If My.Computer.Network.IsAvailable = True Then
 
             Dim SQLcon As New SqlConnection
-            SQLcon.ConnectionString = "Data Source=203.0.113.10,1533\Sql2008;Initial Catalog=intelliActivation;Persist Security Info=True;User ID=YOUR_DB_USER;Password=YOUR_DB_PASSWORD"
+            SQLcon.ConnectionString = Configuration.ConfigurationManager.ConnectionStrings("intelliActivation").ConnectionString
 
             Dim sc As New SqlCommand
             sc.Connection = SQLcon
@@ -119,7 +120,7 @@ Public Class Trialover
                 Me.base64encoded = lic
 
                 Dim licresm As RegistryKey
-                licresm = Registry.LocalMachine.CreateSubKey("Software\QualeTraSolutions\IntelligetLock")
+                licresm = Registry.LocalMachine.CreateSubKey("Software\MireDor\IntelligetLock")
                 licresm.SetValue("licode", lic)
                 MsgBox("Thank you for activating Intelligent Lock. Please restart the software")
                 End
@@ -136,7 +137,7 @@ Public Class Trialover
         If My.Computer.Network.IsAvailable = True Then
 
             Dim SQLcon As New SqlConnection
-            SQLcon.ConnectionString = "Data Source=203.0.113.10,1533\Sql2008;Initial Catalog=intelliActivation;Persist Security Info=True;User ID=YOUR_DB_USER;Password=YOUR_DB_PASSWORD"
+            SQLcon.ConnectionString = Configuration.ConfigurationManager.ConnectionStrings("intelliActivation").ConnectionString
 
             Dim sc As New SqlCommand
             sc.Connection = SQLcon
@@ -165,7 +166,7 @@ Public Class Trialover
                 Me.base64encoded = lic
 
                 Dim licresm As RegistryKey
-                licresm = Registry.LocalMachine.CreateSubKey("Software\QualeTraSolutions\IntelligetLock")
+                licresm = Registry.LocalMachine.CreateSubKey("Software\MireDor\IntelligetLock")
                 licresm.SetValue("licode", lic)
                 End
             Else
@@ -181,7 +182,7 @@ Public Class Trialover
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
         On Error Resume Next
         Dim loc As String
-        loc = My.Computer.FileSystem.ReadAllText("C:\ProgramData\QualeTraSolutions\IntelligentLock\loc\location.P CELL")
+        loc = My.Computer.FileSystem.ReadAllText("C:\ProgramData\MireDor\IntelligentLock\loc\location.P CELL")
         If loc = "India  " Then
             System.Diagnostics.Process.Start("https://www.payupaisa.com/store/buy/qualetrasolutions")
         Else
