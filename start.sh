@@ -9,6 +9,8 @@ done
 loc='run/C:\ProgramData\MireDor\IntelligentLock\loc\'
 mkdir -p run/registry "/Program Files/MireDor/IntelligentLock"
 cp stubs/Intelligentlock/bin/Debug/net48/Intelligentlock.exe "/Program Files/MireDor/IntelligentLock/Intelligentlock.exe"
+# Mono finds the program there and hands the path as written to the mono it starts, which opens it in the working folder.
+ln -sf "/Program Files/MireDor/IntelligentLock/Intelligentlock.exe" 'run/C:\Program Files\MireDor\IntelligentLock\Intelligentlock.exe'
 [ -e "${loc}pa.P CELL" ] || cp "src/loc/pa.P CELL" "${loc}pa.P CELL"
 [ -e run/activation.data ] || cp stubs/ActivationServer/activation.data run/activation.data
 if ! (exec 3<>/dev/tcp/127.0.0.1/1533) 2>/dev/null; then
