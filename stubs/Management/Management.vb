@@ -37,19 +37,19 @@ Namespace Global.System.Management
         Public Function [Get]() As ManagementObjectCollection
             Dim found As New ManagementObjectCollection()
             Dim className As String = query.Substring(query.ToLowerInvariant().LastIndexOf(" from ") + 6).Trim()
-            Dim value As String = Nothing
+            Dim value As String
             If className.Equals("Win32_processor", StringComparison.OrdinalIgnoreCase) Then
                 value = ProcessorId()
                 If value IsNot Nothing Then found.Add(New ManagementObject("ProcessorID", value))
             ElseIf className.Equals("Win32_BaseBoard", StringComparison.OrdinalIgnoreCase) Then
-                value = FirstLine("/sys/class/dmi/id/board_serial")
-                If value Is Nothing Then value = FirstLine("/etc/machine-id")
+                value = ReadTrimmed("/sys/class/dmi/id/board_serial")
+                If value Is Nothing Then value = ReadTrimmed("/etc/machine-id")
                 If value IsNot Nothing Then found.Add(New ManagementObject("SerialNumber", value))
             End If
             Return found
         End Function
 
-        Private Shared Function FirstLine(path As String) As String
+        Private Shared Function ReadTrimmed(path As String) As String
             Try
                 Dim text As String = IO.File.ReadAllText(path).Trim()
                 If text <> "" Then Return text
@@ -58,16 +58,15 @@ Namespace Global.System.Management
             Return Nothing
         End Function
 
-        ' The x86 CPUID signature (family, model, stepping) or the Arm MIDR, read from /proc/cpuinfo.
+        ' The x86 CPUID signature (family, model, stepping) or the Arm MIDR, from the first processor in /proc/cpuinfo.
         Private Shared Function ProcessorId() As String
             Dim info As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
-            Dim cpuinfo As String = FirstLine("/proc/cpuinfo")
+            Dim cpuinfo As String = ReadTrimmed("/proc/cpuinfo")
             If cpuinfo Is Nothing Then Return Nothing
             For Each line As String In cpuinfo.Split(ControlChars.Lf)
                 Dim colon As Integer = line.IndexOf(":"c)
                 If colon < 0 Then Continue For
                 Dim key As String = line.Substring(0, colon).Trim()
-                If key = "" AndAlso info.Count > 0 Then Exit For
                 Dim text As String = line.Substring(colon + 1).Trim()
                 Dim number As Integer
                 If text.StartsWith("0x") Then
