@@ -1,4 +1,3 @@
-Imports System.Net.Sockets
 Imports System.Reflection
 Imports System.Threading
 
@@ -96,20 +95,10 @@ Friend Class Machine
         Dim data As String = Path.Combine(folder, "activation.data")
         File.WriteAllLines(data, {DefaultData}.Concat(rows))
         Dim exe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ActivationServer.exe")
-        server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ """ & data & """") With {.UseShellExecute = False})
-        Dim listening As Boolean = False
-        For attempt As Integer = 1 To 100
-            Try
-                Using probe As New TcpClient("127.0.0.1", 1533)
-                    listening = True
-                End Using
-                Exit For
-            Catch ex As SocketException
-                If server.HasExited Then Exit For
-                Thread.Sleep(100)
-            End Try
-        Next
-        If Not listening OrElse server.HasExited Then Throw New InvalidOperationException("The activation server stand-in did not start.")
+        server = Process.Start(New ProcessStartInfo("mono", """" & exe & """ """ & data & """") With {
+            .UseShellExecute = False, .RedirectStandardOutput = True})
+        ' It says that it listens once it does; a server that cannot take the port ends instead.
+        If server.StandardOutput.ReadLine() Is Nothing Then Throw New InvalidOperationException("The activation server stand-in did not start.")
     End Sub
 
     Public ReadOnly Property ServerData As String
