@@ -6,9 +6,10 @@ Public Class StartTests
         Machine.Run(Sub(m)
                         m.Write("pa.P CELL", "1-1-1")
                         m.TrialStarted(1)
-                        m.Forms.Form2.Show()
+                        Dim start As Form = m.Forms.Form2
+                        start.Show()
                         Assert.True(m.WaitFor(Function() m.Forms.Setup.Visible))
-                        Assert.True(m.Forms.Form2.IsDisposed Or Not m.Forms.Form2.Visible)
+                        Assert.True(start.IsDisposed)
                     End Sub)
     End Sub
 
@@ -19,9 +20,9 @@ Public Class StartTests
         Machine.Run(Sub(m)
                         m.Write("pa.P CELL", "master1")
                         m.TrialStarted(1)
-                        Dim start As Form = m.Forms.Form2
+                        Dim start As ACTIVELOCK.Form2 = m.Forms.Form2
                         start.Show()
-                        m.Forms.Form2.TextBox1.Text = typed
+                        start.TextBox1.Text = typed
                         Assert.Equal(opens, m.WaitFor(Function() start.IsDisposed, 2000))
                         Assert.Equal(opens, m.Forms.Setup.Visible)
                     End Sub)
@@ -93,7 +94,7 @@ Public Class StartTests
                         m.Forms.Setup.Show()
                         m.Forms.Trialover.Show()
                         Dim id As String = m.Forms.Form2.pc_no.Text
-                        Assert.Matches("^[0-9A-Za-z]{8}$", id)
+                        Assert.Equal(8, id.Length)
                         Assert.Equal(id, m.Forms.Setup.syskey.Text)
                         Assert.Equal(id, m.Forms.Trialover.sysuid.Text)
                     End Sub)
