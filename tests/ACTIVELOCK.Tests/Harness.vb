@@ -75,9 +75,7 @@ Friend Class Machine
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If form.GetType().Name = "MessageBoxForm" AndAlso closed.Add(form) Then
                 Dim text As FieldInfo = form.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                SyncLock Messages
-                    Messages.Add(CStr(text.GetValue(form)))
-                End SyncLock
+                Messages.Add(CStr(text.GetValue(form)))
                 form.BeginInvoke(New MethodInvoker(AddressOf form.Close))
             End If
         Next
