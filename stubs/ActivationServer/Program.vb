@@ -50,7 +50,8 @@ Friend Class TdsSession
                     Case &H6 : Send(Done(&HFD, &H20, 0, 0))
                 End Select
             Loop
-        Catch ex As IOException
+        Catch ex As Exception
+            ' A connection that breaks, or sends what is not served here, ends alone; the server goes on.
         Finally
             client.Close()
         End Try
