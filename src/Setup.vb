@@ -137,6 +137,7 @@ Public Class Setup
             Dim pawd11 = PA1.Text
             If PA1.Text = PA2.Text And glock <> "" Then
                 My.Computer.FileSystem.WriteAllText("C:\ProgramData\MireDor\IntelligentLock\loc\pa.P CELL", pawd11, False)
+                My.Computer.FileSystem.WriteAllText("C:\ProgramData\MireDor\IntelligentLock\loc\na.P CELL", glock, False)
                 Dim mn As String = My.Computer.FileSystem.ReadAllText("C:\ProgramData\MireDor\IntelligentLock\loc\em.P CELL")
                 email.Text = mn
                 If My.Computer.Network.IsAvailable = True Then
@@ -147,6 +148,7 @@ Public Class Setup
                     myConnection.ConnectionString = Configuration.ConfigurationManager.ConnectionStrings("intelliActivation").ConnectionString
 
                     BackgroundWorker1_DoWork(sender, e)
+                    Err.Clear()
                     myConnection.Open()
                     Dim cmd As SqlCommand
 
@@ -158,12 +160,11 @@ Public Class Setup
                     cmd.Parameters.AddWithValue("@sys_id", syskey.Text)
                     cmd.ExecuteNonQuery()
                     myConnection.Close()
-                    My.Computer.FileSystem.WriteAllText("C:\ProgramData\MireDor\IntelligentLock\loc\na.P CELL", glock, False)
-
-                Else
-                    MessageBox.Show("Please correct the master passwords")
-
+                    If Err.Number <> 0 Then MessageBox.Show("The master password could not be saved on the server")
                 End If
+            Else
+                MessageBox.Show("Please correct the master passwords")
+                Exit Sub
             End If
 
 
@@ -205,6 +206,7 @@ Public Class Setup
             Dim pawd11 = PA1.Text
             If PA1.Text = PA2.Text And glock <> "" Then
                 My.Computer.FileSystem.WriteAllText("C:\ProgramData\MireDor\IntelligentLock\loc\pa.P CELL", pawd11, False)
+                My.Computer.FileSystem.WriteAllText("C:\ProgramData\MireDor\IntelligentLock\loc\na.P CELL", glock, False)
                 Dim mn As String = My.Computer.FileSystem.ReadAllText("C:\ProgramData\MireDor\IntelligentLock\loc\em.P CELL")
                 email.Text = mn
                 If My.Computer.Network.IsAvailable = True Then
@@ -215,6 +217,7 @@ Public Class Setup
                     myConnection.ConnectionString = Configuration.ConfigurationManager.ConnectionStrings("intelliActivation").ConnectionString
 
                     BackgroundWorker1_DoWork(sender, e)
+                    Err.Clear()
                     myConnection.Open()
                     Dim cmd As SqlCommand
 
@@ -228,14 +231,11 @@ Public Class Setup
 
                     cmd.ExecuteNonQuery()
                     myConnection.Close()
-                    My.Computer.FileSystem.WriteAllText("C:\ProgramData\MireDor\IntelligentLock\loc\na.P CELL", glock, False)
-
-
-
+                    If Err.Number <> 0 Then MessageBox.Show("The master password could not be saved on the server")
                 End If
             Else
                 MessageBox.Show("Please correct the master passwords")
-
+                Exit Sub
             End If
 
 
@@ -535,7 +535,7 @@ Public Class Setup
                 My.Computer.FileSystem.WriteAllText("C:\ProgramData\MireDor\IntelligentLock\loc\na.P CELL", glock, False)
             Else
                 MessageBox.Show("Please correct the master passwords")
-
+                Exit Sub
             End If
 
 
@@ -620,7 +620,7 @@ Public Class Setup
                 My.Computer.FileSystem.WriteAllText("C:\ProgramData\MireDor\IntelligentLock\loc\na.P CELL", glock, False)
             Else
                 MessageBox.Show("Please correct the master passwords")
-
+                Exit Sub
             End If
             Me.Visible = False
 

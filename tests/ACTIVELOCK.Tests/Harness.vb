@@ -105,7 +105,7 @@ Friend Class Machine
         End Get
     End Property
 
-    Private Sub StopServer()
+    Public Sub StopServer()
         If server Is Nothing Then Return
         If Not server.HasExited Then server.Kill()
         server.WaitForExit()

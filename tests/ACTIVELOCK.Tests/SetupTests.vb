@@ -24,6 +24,24 @@ Public Class SetupTests
                     End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Next_WithTheServerUnreachable_SavesLocally_AndSaysSo()
+        Machine.Run(Sub(m)
+                        m.TrialStarted(1)
+                        m.StopServer()
+                        Dim setup As ACTIVELOCK.Setup = m.Forms.Setup
+                        setup.Show()
+                        setup.PA1.Text = "master1"
+                        setup.PA2.Text = "master1"
+                        setup.TextBox3.Text = "normal"
+                        Machine.Click(setup.nextt)
+                        Assert.Equal({"The master password could not be saved on the server"}, m.Messages)
+                        Assert.Equal("master1", m.Read("pa.P CELL"))
+                        Assert.Equal("normal", m.Read("na.P CELL"))
+                        Assert.True(m.Forms.Intelligent_lock.Visible)
+                    End Sub)
+    End Sub
+
     <Theory>
     <InlineData("other1", "normal", "Please correct all fields")>
     <InlineData("master1", "ab", "Intelligent Lock password must have a minimum of 3 charectors")>
