@@ -86,13 +86,13 @@ Public Class Intelligent_lock
     Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PA2.TextChanged
         On Error Resume Next
         If PA1T.Text <= 1 Then
+            If PA1.Text <> "" Then
+                MsgBox("Do not use copy or past")
+            End If
             PA1.Text = ""
             PA1T.Text = ""
             PA2.Text = ""
             PA2T.Text = ""
-            If PA1.Text <> "" Then
-                MsgBox("Do not use copy or past")
-            End If
         End If
 
         If PA2.Text <> "" Then
@@ -261,6 +261,10 @@ Public Class Intelligent_lock
 
             My.Computer.FileSystem.WriteAllText("C:\ProgramData\MireDor\IntelligentLock\loc\upp.P CELL", b, False)
             My.Computer.FileSystem.WriteAllText("C:\ProgramData\MireDor\IntelligentLock\loc\low.P CELL", a, False)
+            If Err.Number <> 0 Then
+                MsgBox("Password not set")
+                Exit Function
+            End If
 
             If Assistantpanel.Visible Then
                 AxWindowsMediaPlayer1.URL = path11 & "sounds\pass active.mp3"
@@ -290,7 +294,7 @@ Public Class Intelligent_lock
         My.Computer.FileSystem.WriteAllText("C:\ProgramData\MireDor\IntelligentLock\loc\assist.P CELL", "1", False)
         off.Visible = False
         on1.Visible = True
-        AxWindowsMediaPlayer1.URL = " C:\ProgramData\MireDor\IntelligentLock\loc\sounds\type 4 times.mp3"
+        AxWindowsMediaPlayer1.URL = path11 & "sounds\type 4 times.mp3"
         Assistantpanel.Visible = True
 
     End Sub

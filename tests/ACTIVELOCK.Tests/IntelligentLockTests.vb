@@ -39,6 +39,22 @@ Public Class IntelligentLockTests
                     End Sub)
     End Sub
 
+    <Fact>
+    Public Sub Next_WhenTheRhythmCannotBeSaved_SaysPasswordNotSet()
+        Machine.Run(Sub(m)
+                        Dim form As ACTIVELOCK.Intelligent_lock = Learning(m)
+                        ' A folder where the file should be: the file cannot be written.
+                        Directory.CreateDirectory("C:\ProgramData\MireDor\IntelligentLock\loc\upp.P CELL")
+                        Type(form.PA1, form.Timer1, 4)
+                        Type(form.PA2, form.Timer2, 4)
+                        Type(form.PA3, form.Timer3, 4)
+                        Type(form.PA4, form.Timer4, 4)
+                        Machine.Click(form.NEXTT1)
+                        Assert.Equal({"Password not set"}, m.Messages)
+                        Assert.False(form.Locknow.Visible)
+                    End Sub)
+    End Sub
+
     ' A typing may be 1 tick slower or faster than the one before; from the third on, also 2 ticks faster.
     <Theory>
     <InlineData(4, 6, 6, 6, 2)>
