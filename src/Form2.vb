@@ -212,13 +212,14 @@ Public Class Form2
 
             con.Open()
 
-            v = cmd.ExecuteScalar
-            If v > App_ver.Text Then
+            v = cmd.ExecuteScalar.ToString
+            con.Close()
+            If Val(v) > Val(App_ver.Text) Then
                 Dim dialres As DialogResult = MessageBox.Show("A new version of this software is now available.Do you want to download it now ?", "Update Available", MessageBoxButtons.YesNoCancel)
                 If dialres = DialogResult.Cancel Then
                 ElseIf dialres = DialogResult.No Then
                 ElseIf dialres = DialogResult.Yes Then
-                    System.Diagnostics.Process.Start("http://downloads.example/intelligentlock/Intelligentlockupdate.msi")
+                    System.Diagnostics.Process.Start("https://downloads.example/intelligentlock/Intelligentlockupdate.msi")
                 End If
             End If
 

@@ -174,7 +174,7 @@ Public Class settings
         Dim c As String = My.Application.Info.DirectoryPath
         Dim path4 As String = "C:\Program Files\MireDor\IntelligentLock\customback"
         Picadd.Text = s1
-        Me.BackgroundImage = speeon.Image
+        Me.BackgroundImage = Image.FromFile(s1)
         IO.File.Copy(s, path4, True)
     End Sub
     
