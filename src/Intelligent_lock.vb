@@ -65,7 +65,7 @@ Public Class Intelligent_lock
         End If
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PA1.TextChanged
+    Private Sub PA1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PA1.TextChanged
         On Error Resume Next
         If PA1.Text <> "" Then
             Timer1.Enabled = True
@@ -83,7 +83,7 @@ Public Class Intelligent_lock
 
         End If
     End Sub
-    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PA2.TextChanged
+    Private Sub PA2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PA2.TextChanged
         On Error Resume Next
         If PA1T.Text <= 1 Then
             If PA1.Text <> "" Then
@@ -111,7 +111,7 @@ Public Class Intelligent_lock
             If dan >= 2 Or dan <= -2 Then
                 PA2.BackColor = Color.LightPink
                 If Assistantpanel.Visible Then
-                    Call worngpass()
+                    Call wrongpattern()
                     count.Text = Val(count.Text) + 1
                 End If
             End If
@@ -121,7 +121,7 @@ Public Class Intelligent_lock
 
         End If
     End Sub
-    Function worngpass() As Boolean
+    Function wrongpattern() As Boolean
         On Error Resume Next
         If Val(count.Text) = 0 Then
             AxWindowsMediaPlayer1.URL = path11 & "sounds\pattern is different.mp3"
@@ -141,7 +141,7 @@ Public Class Intelligent_lock
 
         End If
     End Function
-    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PA3.TextChanged
+    Private Sub PA3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PA3.TextChanged
         On Error Resume Next
         If PA3.Text <> "" Then
 
@@ -160,7 +160,7 @@ Public Class Intelligent_lock
             If dan >= 3 Or dan <= -2 Then
                 PA3.BackColor = Color.LightPink
                 If Assistantpanel.Visible Then
-                    Call worngpass()
+                    Call wrongpattern()
                     count.Text = Val(count.Text) + 1
                 End If
             End If
@@ -172,7 +172,7 @@ Public Class Intelligent_lock
         End If
     End Sub
 
-    Private Sub TextBox4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PA4.TextChanged
+    Private Sub PA4_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PA4.TextChanged
         On Error Resume Next
         If PA4.Text <> "" Then
 
@@ -193,7 +193,7 @@ Public Class Intelligent_lock
             If dan >= 3 Or dan <= -2 Then
                 PA4.BackColor = Color.LightPink
                 If Assistantpanel.Visible Then
-                    Call worngpass()
+                    Call wrongpattern()
                     count.Text = Val(count.Text) + 1
                 End If
             End If
@@ -393,11 +393,9 @@ Public Class Intelligent_lock
         Dim loc As String
         loc = My.Computer.FileSystem.ReadAllText("C:\ProgramData\MireDor\IntelligentLock\loc\location.P CELL")
         If loc = "India  " Then
-            Dim auiURL As String = "https://www.payupaisa.com/store/buy/miredor"
-            System.Diagnostics.Process.Start(auiURL)
+            System.Diagnostics.Process.Start("https://www.payupaisa.com/store/buy/miredor")
         Else
-            Dim auiURL As String = "https://www.paypal.com/cgi-bin/webscr?cmd=_s-xclick&hosted_button_id=YOUR_BUTTON_ID"
-            System.Diagnostics.Process.Start(auiURL)
+            System.Diagnostics.Process.Start("https://www.paypal.com/cgi-bin/webscr?cmd=_s-xclick&hosted_button_id=YOUR_BUTTON_ID")
         End If
 
     End Sub
