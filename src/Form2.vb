@@ -17,7 +17,6 @@ Public Class Form2
 
     Dim swid As String = ""
     Dim base64encoded As String = 1
-    Dim path11 As String = System.AppDomain.CurrentDomain.BaseDirectory
 
     Private Sub Form2_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next

@@ -1,6 +1,6 @@
 Public Class Intelligent_lock
 
-    Private path11 As String = AppDomain.CurrentDomain.BaseDirectory
+    Private appFolder As String = AppDomain.CurrentDomain.BaseDirectory
 
     Private Sub Panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Panel1.Paint
 
@@ -43,7 +43,7 @@ Public Class Intelligent_lock
 
         End If
         If Assistantpanel.Visible = True Then
-            AxWindowsMediaPlayer1.URL = path11 & "sounds\type 4 times.mp3"
+            AxWindowsMediaPlayer1.URL = appFolder & "sounds\type 4 times.mp3"
 
         End If
 
@@ -124,18 +124,18 @@ Public Class Intelligent_lock
     Function wrongpattern() As Boolean
         On Error Resume Next
         If Val(count.Text) = 0 Then
-            AxWindowsMediaPlayer1.URL = path11 & "sounds\pattern is different.mp3"
+            AxWindowsMediaPlayer1.URL = appFolder & "sounds\pattern is different.mp3"
 
 
         ElseIf count.Text = 2 Then
-            AxWindowsMediaPlayer1.URL = path11 & "sounds\pass diff 2.mp3"
+            AxWindowsMediaPlayer1.URL = appFolder & "sounds\pass diff 2.mp3"
 
 
         ElseIf count.Text = 4 Then
-            AxWindowsMediaPlayer1.URL = path11 & "sounds\pass diff 3.mp3"
+            AxWindowsMediaPlayer1.URL = appFolder & "sounds\pass diff 3.mp3"
 
         ElseIf count.Text = 7 Then
-            AxWindowsMediaPlayer1.URL = path11 & "sounds\redo.mp3"
+            AxWindowsMediaPlayer1.URL = appFolder & "sounds\redo.mp3"
             tip1.Show()
 
 
@@ -208,7 +208,7 @@ Public Class Intelligent_lock
         End If
         If (PA1.BackColor = Color.LightGreen) And (PA2.BackColor = Color.LightGreen) And (PA3.BackColor = Color.LightGreen) And (PA4.BackColor = Color.LightGreen) Then
             If Assistantpanel.Visible Then
-                AxWindowsMediaPlayer1.URL = path11 & "sounds\patter recognised success.mp3"
+                AxWindowsMediaPlayer1.URL = appFolder & "sounds\patter recognised success.mp3"
             End If
         End If
     End Sub
@@ -267,7 +267,7 @@ Public Class Intelligent_lock
             End If
 
             If Assistantpanel.Visible Then
-                AxWindowsMediaPlayer1.URL = path11 & "sounds\pass active.mp3"
+                AxWindowsMediaPlayer1.URL = appFolder & "sounds\pass active.mp3"
             End If
             MsgBox("Intelligent Password is set successfully")
             Locknow.Visible = True
@@ -278,7 +278,7 @@ Public Class Intelligent_lock
         Else
 
             If Assistantpanel.Visible Then
-                AxWindowsMediaPlayer1.URL = path11 & "sounds\pass not set.mp3"
+                AxWindowsMediaPlayer1.URL = appFolder & "sounds\pass not set.mp3"
             End If
             MsgBox("Password not set")
         End If
@@ -294,7 +294,7 @@ Public Class Intelligent_lock
         My.Computer.FileSystem.WriteAllText("C:\ProgramData\MireDor\IntelligentLock\loc\assist.P CELL", "1", False)
         off.Visible = False
         on1.Visible = True
-        AxWindowsMediaPlayer1.URL = path11 & "sounds\type 4 times.mp3"
+        AxWindowsMediaPlayer1.URL = appFolder & "sounds\type 4 times.mp3"
         Assistantpanel.Visible = True
 
     End Sub

@@ -5,7 +5,7 @@ Imports System.Management
 
 Public Class Setup
     Dim swid As String = ""
-    Dim path11 As String = AppDomain.CurrentDomain.BaseDirectory
+    Dim appFolder As String = AppDomain.CurrentDomain.BaseDirectory
     Private Sub PA2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PA2.Click
         If PA1.PasswordChar = "*" Then
             PA1.PasswordChar = ""
@@ -38,7 +38,7 @@ Public Class Setup
         On Error Resume Next
         If Assistantpanel.Visible = True And OK1.Visible = False Then
             If PA1.Text <> PA2.Text Then
-                AxWindowsMediaPlayer1.URL = path11 & "sounds\pass not match.mp3"
+                AxWindowsMediaPlayer1.URL = appFolder & "sounds\pass not match.mp3"
                 passmatch.Text = "no"
             End If
         End If
@@ -58,7 +58,7 @@ Public Class Setup
                 If Assistantpanel.Visible = True Then
                     If passmatch.Text = "no" Then
 
-                        AxWindowsMediaPlayer1.URL = path11 & "sounds\password mached.mp3"
+                        AxWindowsMediaPlayer1.URL = appFolder & "sounds\password mached.mp3"
                         passmatch.Text = "ok"
                     End If
                 Else
@@ -181,7 +181,7 @@ Public Class Setup
 
                 If Assistantpanel.Visible = True Then
 
-                    AxWindowsMediaPlayer1.URL = path11 & "sounds\pass cant be same.mp3"
+                    AxWindowsMediaPlayer1.URL = appFolder & "sounds\pass cant be same.mp3"
 
                 End If
                 MessageBox.Show("EMERGENCY PASSWORD CAN NOT BE SAME AS NORMAL PASSWORD")
@@ -252,7 +252,7 @@ Public Class Setup
 
                     If Assistantpanel.Visible = True Then
 
-                        AxWindowsMediaPlayer1.URL = path11 & "sounds\pass cant be same.mp3"
+                        AxWindowsMediaPlayer1.URL = appFolder & "sounds\pass cant be same.mp3"
 
                     End If
                     MessageBox.Show("EMERGENCY PASSWORD CAN NOT BE SAME AS NORMAL PASSWORD")
@@ -350,10 +350,10 @@ Public Class Setup
         randomValue = generator.Next(1, 4)
 
         If randomValue = 1 Then
-            AxWindowsMediaPlayer1.URL = path11 & "sounds\Hello.mp3"
+            AxWindowsMediaPlayer1.URL = appFolder & "sounds\Hello.mp3"
         Else
             If randomValue = 3 Then
-                AxWindowsMediaPlayer1.URL = path11 & "sounds\Hai.mp3"
+                AxWindowsMediaPlayer1.URL = appFolder & "sounds\Hai.mp3"
             Else
                 funonface()
 
@@ -367,7 +367,7 @@ Public Class Setup
 
         On Error Resume Next
         If Val(count1.Text) > 9 Then
-            AxWindowsMediaPlayer1.URL = path11 & "sounds\fun on face.mp3"
+            AxWindowsMediaPlayer1.URL = appFolder & "sounds\fun on face.mp3"
             count1.Text = 0
         End If
     End Function
@@ -382,7 +382,7 @@ Public Class Setup
 
 
         Else
-            AxWindowsMediaPlayer1.URL = path11 & "sounds\hello2.mp3"
+            AxWindowsMediaPlayer1.URL = appFolder & "sounds\hello2.mp3"
         End If
 
         Assistantpanel.Visible = True
@@ -553,7 +553,7 @@ Public Class Setup
 
                     If Assistantpanel.Visible = True Then
 
-                        AxWindowsMediaPlayer1.URL = path11 & "sounds\pass cant be same.mp3"
+                        AxWindowsMediaPlayer1.URL = appFolder & "sounds\pass cant be same.mp3"
 
                     End If
                     MessageBox.Show("INTELLIGENT PASSWORD \ EMERGENCY PASSWORD CAN NOT BE SAME AS NORMAL PASSWORD")
@@ -635,7 +635,7 @@ Public Class Setup
 
                     If Assistantpanel.Visible = True Then
 
-                        AxWindowsMediaPlayer1.URL = path11 & "sounds\pass cant be same.mp3"
+                        AxWindowsMediaPlayer1.URL = appFolder & "sounds\pass cant be same.mp3"
 
                     End If
                     MessageBox.Show("INTELLIGENT PASSWORD \ EMERGENCY PASSWORD CAN NOT BE SAME AS NORMAL PASSWORD")

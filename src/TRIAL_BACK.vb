@@ -6,7 +6,6 @@ Public Class TRIAL_BACK
         Trial.TopMost = True
     End Sub
 
-    Dim path11 As String = AppDomain.CurrentDomain.BaseDirectory
     Private Sub TRIAL_BACK_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         On Error Resume Next
         Trial.TopMost = True

@@ -14,7 +14,6 @@ Public Class Trialover
     Private Sub Label4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label4.Click
         End
     End Sub
-    Dim path11 As String = System.AppDomain.CurrentDomain.BaseDirectory
     Private Sub Trialover_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
         swidcreation()

@@ -1,5 +1,4 @@
 Public Class settings
-    Private path11 As String = AppDomain.CurrentDomain.BaseDirectory
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         On Error Resume Next
         OpenFileDialog1.ShowDialog()
