@@ -571,9 +571,7 @@ Public Class Setup
 
         Dim mbs As ManagementObjectSearcher
         Dim cpu As String
-        Dim bb As String
         Dim sysid As String
-        Dim syskey1 As String
         Dim mbsList As ManagementObjectCollection = Nothing
         Dim searcher As ManagementObjectSearcher = New ManagementObjectSearcher("Select * From Win32_processor")
         mbsList = searcher.Get
@@ -585,17 +583,14 @@ Public Class Setup
         mbs = New ManagementObjectSearcher _
     ("SELECT * FROM Win32_BaseBoard")
         Dim mbsList1 As ManagementObjectCollection = mbs.Get
-        Dim bsi10 As String = ""
-        Dim bsi11 As String = ""
+        Dim board As String = ""
 
         For Each mo1 As ManagementObject In mbsList1
-            bsi10 = (CType(mo1("SerialNumber"), String).Substring(0, 4))
+            board = CType(mo1("SerialNumber"), String).Substring(0, 4)
         Next
-        sysid = bsi10.ToString + cpu.ToString
+        sysid = board + cpu
 
-        syskey1 = sysid
-        bb = syskey1
-        swid = bb
+        swid = sysid
         syskey.Text = swid
 
 

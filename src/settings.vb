@@ -168,13 +168,11 @@ Public Class settings
 
 
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
-        Dim s1 As String = OpenFileDialog1.FileName
-        Dim s As String = s1
-        Dim c As String = My.Application.Info.DirectoryPath
-        Dim path4 As String = "C:\Program Files\MireDor\IntelligentLock\customback"
-        Picadd.Text = s1
-        Me.BackgroundImage = Image.FromFile(s1)
-        IO.File.Copy(s, path4, True)
+        Dim picture As String = OpenFileDialog1.FileName
+        Dim customBack As String = "C:\Program Files\MireDor\IntelligentLock\customback"
+        Picadd.Text = picture
+        Me.BackgroundImage = Image.FromFile(picture)
+        IO.File.Copy(picture, customBack, True)
     End Sub
     
 
