@@ -1,16 +1,5 @@
-Imports System.IO
-Imports System.Diagnostics
-Imports Microsoft.VisualBasic
 Imports System.Management
-Imports System.Security.Cryptography
-Imports System.Text
-Imports System.Data.OleDb
-Imports Microsoft.Win32
-Imports System.Net.Mail
-Imports System.Net.WebRequestMethods
 Imports System.Data.SqlClient
-Imports File = System.IO.File
-Imports System.Windows.Forms
 
 
 Public Class Form2

@@ -1,6 +1,4 @@
 Imports System.Data.SqlClient
-Imports System.Net.Mail
-Imports System.ComponentModel
 Imports System.Management
 
 Public Class Setup

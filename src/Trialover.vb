@@ -1,8 +1,5 @@
-Imports System.Security.Cryptography
-Imports System.Text
 Imports System.Data.SqlClient
 Imports System.Management
-Imports System.Threading
 Imports Microsoft.Win32
 Public Class Trialover
     Dim swid As String = ""
