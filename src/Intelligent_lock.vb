@@ -106,9 +106,9 @@ Public Class Intelligent_lock
         If PA2.Text = PASS.Text Then
             PA3.Focus()
             PA2.BackColor = Color.LightGreen
-            Dim dan As Integer
-            dan = Val(PA1T.Text) - Val(PA2T.Text)
-            If dan >= 2 Or dan <= -2 Then
+            Dim difference As Integer
+            difference = Val(PA1T.Text) - Val(PA2T.Text)
+            If difference >= 2 Or difference <= -2 Then
                 PA2.BackColor = Color.LightPink
                 If Assistantpanel.Visible Then
                     Call wrongpattern()
@@ -155,9 +155,9 @@ Public Class Intelligent_lock
             PA4.Focus()
 
             PA3.BackColor = Color.LightGreen
-            Dim dan As Integer
-            dan = Val(PA2T.Text) - Val(PA3T.Text)
-            If dan >= 3 Or dan <= -2 Then
+            Dim difference As Integer
+            difference = Val(PA2T.Text) - Val(PA3T.Text)
+            If difference >= 3 Or difference <= -2 Then
                 PA3.BackColor = Color.LightPink
                 If Assistantpanel.Visible Then
                     Call wrongpattern()
@@ -188,9 +188,9 @@ Public Class Intelligent_lock
             NEXTT1.Visible = True
             nextt.Visible = True
             PA4.BackColor = Color.LightGreen
-            Dim dan As Integer
-            dan = Val(PA3T.Text) - Val(PA4T.Text)
-            If dan >= 3 Or dan <= -2 Then
+            Dim difference As Integer
+            difference = Val(PA3T.Text) - Val(PA4T.Text)
+            If difference >= 3 Or difference <= -2 Then
                 PA4.BackColor = Color.LightPink
                 If Assistantpanel.Visible Then
                     Call wrongpattern()
